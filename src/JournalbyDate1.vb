@@ -1,0 +1,2 @@
+Partial Class JournalbyDate
+End Class

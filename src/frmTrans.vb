@@ -1,0 +1,5 @@
+''' <summary>
+''' Holds only the transaction grid laid out in the designer file.
+''' </summary>
+Public Class frmTrans
+End Class
