@@ -7,4 +7,9 @@ Module Publicvariables
     ''' </summary>
     Public con As OleDbConnection = IxvoTradb.IxvoTraconn
 
+    ''' <summary>
+    ''' The escape character that starts the receipt printer's control codes (POS.vb).
+    ''' </summary>
+    Public Const vbEsc As String = ChrW(27)
+
 End Module

@@ -1,0 +1,23 @@
+Namespace My
+
+    Partial Friend NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
+
+        Public Shared ReadOnly Property [Default]() As MySettings
+            Get
+                Return defaultInstance
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Datastore.mdb")> _
+        Public ReadOnly Property DatastoreConnectionString() As String
+            Get
+                Return CType(Me("DatastoreConnectionString"), String)
+            End Get
+        End Property
+    End Class
+End Namespace

@@ -1,0 +1,39 @@
+Imports System.Data.OleDb
+
+Module usableselect
+    Dim cmd As New OleDbCommand
+    Dim da As New OleDbDataAdapter
+
+    ''' <summary>
+    ''' Only sets the shared command's connection and text; filltable runs it.
+    ''' </summary>
+    Public Sub IxvoTraselect(ByVal sql As String)
+        Try
+            con.Open()
+            With cmd
+                .Connection = con
+                .CommandText = sql
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
+        con.Close()
+        da.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Fills a new table from the query IxvoTraselect set and binds it to the grid, whose columns
+    ''' then follow the SELECT list.
+    ''' </summary>
+    Public Sub filltable(ByVal grid As DataGridView)
+        Dim dt As New DataTable
+        Try
+            da.SelectCommand = cmd
+            da.Fill(dt)
+            grid.DataSource = dt
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+End Module
