@@ -2930,3 +2930,14 @@ Public Class DatastoreDataSet2
         End Property
     End Class
 End Class
+
+Namespace DatastoreDataSet2TableAdapters
+
+    Public Class ItemPriceListTableAdapter
+        Inherits DatastoreTableAdapter
+    End Class
+
+    Public Class subcategoryTableAdapter
+        Inherits DatastoreTableAdapter
+    End Class
+End Namespace

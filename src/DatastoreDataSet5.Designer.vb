@@ -1063,3 +1063,14 @@ Public Class DatastoreDataSet5
         End Property
     End Class
 End Class
+
+Namespace DatastoreDataSet5TableAdapters
+
+    Public Class VendorTableAdapter
+        Inherits DatastoreTableAdapter
+
+        Public Overridable Function Fill(ByVal dataTable As DatastoreDataSet5.VendorDataTable) As Integer
+            Return FillFrom(dataTable, "SELECT ID, BusinessName, ContactName, Address1, Address2, City, State, PostCode, Country, Phone, Email, Notes, Fax, Mobile, SubmittedDate FROM Vendor")
+        End Function
+    End Class
+End Namespace

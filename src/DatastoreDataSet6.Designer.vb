@@ -551,3 +551,14 @@ Public Class DatastoreDataSet6
         End Property
     End Class
 End Class
+
+Namespace DatastoreDataSet6TableAdapters
+
+    Public Class ItemTableAdapter
+        Inherits DatastoreTableAdapter
+
+        Public Overridable Function Fill(ByVal dataTable As DatastoreDataSet6.ItemDataTable) As Integer
+            Return FillFrom(dataTable, "SELECT SubCategoryID FROM Item")
+        End Function
+    End Class
+End Namespace

@@ -38,7 +38,7 @@ Public Class ItemAndInventory
 
             With CboCateg
                 .DataSource = ProdDataTable1
-                .DisplayMember = "categname"
+                .DisplayMember = "ID"
                 .ValueMember = "ID"
             End With
 
@@ -100,8 +100,9 @@ Public Class ItemAndInventory
         usableselect.filltable(EditGridView)
 
         ' Stock is summed over all locations. Main on hand is OnHandLoc - QtySold - OnHandAdjus,
-        ' for example 50 - 12 - 3 = 35. HAVING on one ItemID gives at most one row.
-        usableselect.IxvoTraselect("SELECT ItemLocation.ItemID, Sum([OnHandLoc]-[QtySold]-[OnHandAdjus]) AS [On Hand Main Location], Sum(ItemLocation.OnStoreLoc) AS [On Hand Store Room] " & _
+        ' for example 50 - 12 - 3 = 35; store room on hand is OnStoreLoc - OnStoreAdj. HAVING on
+        ' one ItemID gives at most one row.
+        usableselect.IxvoTraselect("SELECT ItemLocation.ItemID, Sum([OnHandLoc]-[QtySold]-[OnHandAdjus]) AS [On Hand Main Location], Sum([OnStoreLoc]-[OnStoreAdj]) AS [On Hand Store Room] " & _
             " FROM(ItemLocation)GROUP BY ItemLocation.ItemID " & _
                                    " HAVING(((ItemLocation.ItemID) = '" & Replace(txtItemId.Text, "'", "''") & "'))")
         usableselect.filltable(InvGridView)

@@ -10,16 +10,25 @@ Public Class ItemLocation
         ' Deletes the row whose ID the last grid click left in lbID; Val turns non-numeric text
         ' into 0.
         Save.IxvoTradelete("DELETE *FROM Location WHERE ID=" & Val(Me.lbID.Text) & "")
+        LoadLocations()
+    End Sub
+
+    Private Sub ItemLocation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadLocations()
+    End Sub
+
+    ''' <summary>
+    ''' The grid shows ID then Name, as the click handlers below read them.
+    ''' </summary>
+    Public Sub LoadLocations()
+        usableselect.IxvoTraselect("SELECT ID, Name FROM Location")
+        usableselect.filltable(LocGridView)
     End Sub
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        ' ShowDialog blocks, so the lines below run only after AddLocation closes.
-        AddLocation.ShowDialog()
         AddLocation.Text = "Change Location Information"
-        usableselect.IxvoTraselect("SELECT ID, LocationName WHERE ID=" & Val(Me.lbID.Text) & "")
+        usableselect.IxvoTraselect("SELECT ID, Name FROM Location WHERE ID=" & Val(Me.lbID.Text) & "")
         Try
-            Dim dt As New DataTable
-            da.SelectCommand = cmd
-            da.Fill(dt)
+            Dim dt As DataTable = usableselect.filltable()
             ' Fields are filled only when a row came back; column 0 goes to txtLocation, column 1
             ' to txtDescrption.
             If dt.Rows.Count > 0 Then
@@ -29,6 +38,8 @@ Public Class ItemLocation
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
+        ' ShowDialog blocks, so the dialog opens with the picked row's fields.
+        AddLocation.ShowDialog()
     End Sub
 
     Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert.Click

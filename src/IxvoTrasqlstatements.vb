@@ -5,7 +5,7 @@ Module IxvoTrasqlstatements
     ''' Only sets the shared command's connection and text. checkresult runs the command later, so
     ''' this must be called first.
     ''' </summary>
-    Public Sub IxvoTrafindthis(ByVal sql As String)
+    Public Sub IxvoTrafindthis(ByVal sql As String, ByVal ParamArray values() As Object)
         Dim ex As Exception
         Try
             ' Open throws if the shared connection is already open. The Catch reports that, and
@@ -14,6 +14,10 @@ Module IxvoTrasqlstatements
             With cmd
                 .Connection = con
                 .CommandText = sql
+                .Parameters.Clear()
+                For Each value As Object In values
+                    .Parameters.AddWithValue("?", value)
+                Next
 
             End With
         Catch ex

@@ -4,15 +4,19 @@ Module Save
     Dim cmd As New OleDbCommand
 
     ''' <summary>
-    ''' Runs one statement on the shared connection; an error is shown and the connection is closed
-    ''' either way.
+    ''' Runs one statement on the shared connection, with the values of its ? placeholders in
+    ''' order; an error is shown and the connection is closed either way.
     ''' </summary>
-    Private Sub IxvoTraexecute(ByVal sql As String)
+    Private Sub IxvoTraexecute(ByVal sql As String, ByVal values() As Object)
         Try
             con.Open()
             With cmd
                 .Connection = con
                 .CommandText = sql
+                .Parameters.Clear()
+                For Each value As Object In values
+                    .Parameters.AddWithValue("?", value)
+                Next
                 .ExecuteNonQuery()
             End With
         Catch ex As Exception
@@ -21,16 +25,16 @@ Module Save
         con.Close()
     End Sub
 
-    Public Sub IxvoTrainsert(ByVal sql As String)
-        IxvoTraexecute(sql)
+    Public Sub IxvoTrainsert(ByVal sql As String, ByVal ParamArray values() As Object)
+        IxvoTraexecute(sql, values)
     End Sub
 
-    Public Sub IxvoTraupdate(ByVal sql As String)
-        IxvoTraexecute(sql)
+    Public Sub IxvoTraupdate(ByVal sql As String, ByVal ParamArray values() As Object)
+        IxvoTraexecute(sql, values)
     End Sub
 
-    Public Sub IxvoTradelete(ByVal sql As String)
-        IxvoTraexecute(sql)
+    Public Sub IxvoTradelete(ByVal sql As String, ByVal ParamArray values() As Object)
+        IxvoTraexecute(sql, values)
     End Sub
 
 End Module

@@ -28,7 +28,8 @@ Public Class VendorListing
     End Sub
 
     Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert.Click
-        AddVendorInfo.ShowDialog()
+        lbVendorID.Text = "Label1"
+        AddVendorInfo.Text = "Add Vendor Information"
         AddVendorInfo.txtName.Text = ""
         AddVendorInfo.txtAdderss1.Text = ""
         AddVendorInfo.txtAddress2.Text = ""
@@ -40,15 +41,14 @@ Public Class VendorListing
         AddVendorInfo.txtEmail.Text = ""
         AddVendorInfo.txtReference.Text = ""
         AddVendorInfo.txtNotes.Text = ""
+        AddVendorInfo.ShowDialog()
 
     End Sub
 
     Private Sub VendorGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles VendorGridView.CellDoubleClick
         lbVendorID.Text = VendorGridView.CurrentRow.Cells(0).Value.ToString
-        AddVendorInfo.ShowDialog()
-
         AddVendorInfo.Text = "Change Vendor Information"
-        sql = "SELECT ID, BusinessName, Address1, Address2, City, State, PostCode, Phone, Email, Reference, Notes, Mobile FROM Vendor"
+        sql = "SELECT BusinessName, Address1, Address2, City, State, PostCode, Phone, Email, Notes, Reference, Mobile FROM Vendor WHERE ID=" & Val(lbVendorID.Text)
         Try
             con.Open()
             With cmd
@@ -79,13 +79,12 @@ Public Class VendorListing
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
+        AddVendorInfo.ShowDialog()
     End Sub
 
     Private Sub btnChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChange.Click
-        AddVendorInfo.ShowDialog()
-
         AddVendorInfo.Text = "Change Vendor Information"
-        sql = "SELECT ID, BusinessName, Address1, Address2, City, State, PostCode, Phone, Email, Reference, Notes, Mobile FROM Vendor"
+        sql = "SELECT BusinessName, Address1, Address2, City, State, PostCode, Phone, Email, Notes, Reference, Mobile FROM Vendor WHERE ID=" & Val(lbVendorID.Text)
         Try
             con.Open()
             With cmd
@@ -116,5 +115,6 @@ Public Class VendorListing
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
+        AddVendorInfo.ShowDialog()
     End Sub
 End Class

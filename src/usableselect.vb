@@ -7,12 +7,16 @@ Module usableselect
     ''' <summary>
     ''' Only sets the shared command's connection and text; filltable runs it.
     ''' </summary>
-    Public Sub IxvoTraselect(ByVal sql As String)
+    Public Sub IxvoTraselect(ByVal sql As String, ByVal ParamArray values() As Object)
         Try
             con.Open()
             With cmd
                 .Connection = con
                 .CommandText = sql
+                .Parameters.Clear()
+                For Each value As Object In values
+                    .Parameters.AddWithValue("?", value)
+                Next
             End With
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
@@ -26,14 +30,21 @@ Module usableselect
     ''' then follow the SELECT list.
     ''' </summary>
     Public Sub filltable(ByVal grid As DataGridView)
+        grid.DataSource = filltable()
+    End Sub
+
+    ''' <summary>
+    ''' The rows of the query IxvoTraselect set; an error is shown and leaves the table empty.
+    ''' </summary>
+    Public Function filltable() As DataTable
         Dim dt As New DataTable
         Try
             da.SelectCommand = cmd
             da.Fill(dt)
-            grid.DataSource = dt
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
-    End Sub
+        Return dt
+    End Function
 
 End Module

@@ -2,6 +2,8 @@ Imports System.IO
 Imports System.Reflection
 Imports QuataTia.My
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Each test starts on a fresh database in its own folder and answers the dialogs the program
 ''' opens, keeping what each of them said.
