@@ -102,7 +102,6 @@ Public Class AddPurchaseOrder
         Else
             Dim dt As New DataTable
             AddPurchaseDetail.btnSelect.Enabled = False
-            AddPurchaseDetail.ShowDialog()
 
             sql = "SELECT PurchaseOrderDetails.ID, PurchaseOrderDetails.PurchaseOrderID, PurchaseOrderDetails.OrderNo, PurchaseOrderDetails.ItemID, PurchaseOrderDetails.OrderQuantity, PurchaseOrderDetails.UnitCost, PurchaseOrderDetails.DateReceived, PurchaseOrderDetails.DeliveryDate, PurchaseOrderDetails.ActualQty, PurchaseOrderDetails.AdjustedQty, PurchaseOrderDetails.ReceivedBy, PurchaseOrderDetails.OrderBy, PurchaseOrderDetails.Comment, PurchaseOrderDetails.ReceivedQty, PurchaseOrderDetails.ItID FROM PurchaseOrderDetails WHERE PurchaseOrderDetails.ID=" & LbDetailId.Text & ""
 
@@ -123,7 +122,7 @@ Public Class AddPurchaseOrder
                 da.Fill(dt)
 
                 If (dt.Rows.Count > 0) Then
-                    AddPurchaseDetail.txtOrderNo.Text = dt.Rows(0)(1).ToString()
+                    AddPurchaseDetail.txtOrderNo.Text = dt.Rows(0)(2).ToString()
                     AddPurchaseDetail.txtItemID.Text = dt.Rows(0)(2).ToString()
                     AddPurchaseDetail.txtOrderQty.Text = dt.Rows(0)(3).ToString()
                     AddPurchaseDetail.txtOrderQty.Text = dt.Rows(0)(4).ToString()
@@ -141,6 +140,7 @@ Public Class AddPurchaseOrder
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try
+            AddPurchaseDetail.ShowDialog()
         End If
     End Sub
 
@@ -159,11 +159,11 @@ Public Class AddPurchaseOrder
 
         If PurchaseOrder.lbId.Text = "Label1" Then
 
-            Dim Total As Integer
+            Dim Total As Decimal
             Dim PTotal As String
 
             For Each row As DataGridViewRow In PuDetailGridView.Rows
-                Total += row.Cells(3).Value
+                Total += row.Cells(5).Value
                 PTotal = Total.ToString
             Next
             IxvoTrainsert("INSERT INTO PurchaseOrders(PurchaseOrderID, VendorID,  StatusID, PaymentAmount, CreatedBy,  CreationDate, SubmittedBy, SubmittedDate) " & _
@@ -184,11 +184,11 @@ Public Class AddPurchaseOrder
 
         Else
 
-            Dim Total As Integer
+            Dim Total As Decimal
             Dim PTotal As String
 
             For Each row As DataGridViewRow In PuDetailGridView.Rows
-                Total += row.Cells(3).Value
+                Total += row.Cells(5).Value
                 PTotal = Total.ToString
                 IxvoTraupdate("UPDATE PurchaseOrders SET VendorID='" & Replace(CboVendor.Text, "'", "''") & "',  StatusID='New', PaymentAmount=" & PTotal & ",  CreatedBy='" & Replace(CboCrBy.Text, "'", "''") & "',  CreationDate='" & Replace(txtCreat.Text, "'", "''") & "', SubmittedBy='" & Replace(txtSubmited.Text, "'", "''") & "',  SubmittedDate='" & Replace(txtExpctDeliv.Text, "'", "''") & "' WHERE PurchaseOrderID=" & LbId.Text & "")
             Next
@@ -216,7 +216,6 @@ Public Class AddPurchaseOrder
         Else
             Dim dt As New DataTable
             AddPurchaseDetail.btnSelect.Enabled = False
-            AddPurchaseDetail.ShowDialog()
 
             sql = "SELECT PurchaseOrderDetails.ID, PurchaseOrderDetails.PurchaseOrderID, PurchaseOrderDetails.OrderNo, PurchaseOrderDetails.ItemID, PurchaseOrderDetails.OrderQuantity, PurchaseOrderDetails.UnitCost, PurchaseOrderDetails.DateReceived, PurchaseOrderDetails.DeliveryDate, PurchaseOrderDetails.ActualQty, PurchaseOrderDetails.AdjustedQty, PurchaseOrderDetails.ReceivedBy, PurchaseOrderDetails.OrderBy, PurchaseOrderDetails.Comment, PurchaseOrderDetails.ReceivedQty, PurchaseOrderDetails.ItID FROM PurchaseOrderDetails WHERE PurchaseOrderDetails.ID=" & LbDetailId.Text & ""
 
@@ -237,7 +236,7 @@ Public Class AddPurchaseOrder
                 da.Fill(dt)
 
                 If (dt.Rows.Count > 0) Then
-                    AddPurchaseDetail.txtOrderNo.Text = dt.Rows(0)(1).ToString()
+                    AddPurchaseDetail.txtOrderNo.Text = dt.Rows(0)(2).ToString()
                     AddPurchaseDetail.txtItemID.Text = dt.Rows(0)(2).ToString()
                     AddPurchaseDetail.txtOrderQty.Text = dt.Rows(0)(3).ToString()
                     AddPurchaseDetail.txtOrderQty.Text = dt.Rows(0)(4).ToString()
@@ -255,6 +254,7 @@ Public Class AddPurchaseOrder
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try
+            AddPurchaseDetail.ShowDialog()
         End If
     End Sub
 

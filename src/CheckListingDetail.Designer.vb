@@ -1340,3 +1340,14 @@ Public Class CheckListingDetail
         End Property
     End Class
 End Class
+
+Namespace CheckListingDetailTableAdapters
+
+    Public Class CheckListingDetailsReportTableAdapter
+        Inherits DatastoreTableAdapter
+
+        Public Overridable Function Fill(ByVal dataTable As CheckListingDetail.CheckListingDetailsReportDataTable) As Integer
+            Return FillFrom(dataTable, "SELECT * FROM CheckListingDetailsReport")
+        End Function
+    End Class
+End Namespace

@@ -23,7 +23,7 @@ Public Class ClosedCheck
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim total As Integer
+        Dim total As Decimal
         Dim Row As DataGridViewRow
 
         sql = "INSERT INTO ItemLocation ( ItemID, Description, LocationID, OnHandLoc, LastSales, Status, ReceiptNo ) SELECT Transaction.ItemID, Transaction.Description, Transaction.Location, Transaction.Qty, Transaction.DateAdded, Transaction.Status, Transaction.ReceiptNo  FROM([Transaction])WHERE (((Transaction.ReceiptNo)='" & txtHoldID.Text & "'))"

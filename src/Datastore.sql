@@ -62,3 +62,17 @@ INSERT INTO AuditedDate VALUES (4, NULL);
 INSERT INTO Location (Name) VALUES ('Restaurant');
 INSERT INTO Location (Name) VALUES ('Bar');
 INSERT INTO Location (Name) VALUES ('Gift Shop');
+CREATE VIEW CheckListingDetailsReport AS SELECT ID, ItemID, CategoryID, Description, TaxRateID, Barcode, Location, Qty,
+  DiscountAmount, Discount, Price, Amount, Status, TableNo, ServerName, PaymentID, PaymentTypeID, UserID, DateAdded,
+  AuditDate, Print, ReceiptNo, VoidReason FROM [Transaction] ORDER BY ReceiptNo, ID;
+CREATE VIEW PrintJournalbydate AS SELECT ID, ItemID, CategoryID, Description, TaxRateID, Barcode, Location, Qty,
+  DiscountAmount, Discount, Price, Amount, Status, TableNo, ServerName, PaymentID, PaymentTypeID, UserID, DateAdded,
+  AuditDate, Print, ReceiptNo, VoidReason FROM [Transaction] ORDER BY DateAdded, ID;
+CREATE VIEW InventoryValueReport AS SELECT ItemLocation.ItemID, Item.ItemName AS Description,
+  Sum(QtySold) AS SumOfQtySold, Sum(OnHandLoc) AS SumOfOnHandLoc, Sum(OnHandLoc - QtySold - OnHandAdjus) AS RemainOnLoc,
+  Sum(OnHandAdjus) AS SumOfOnHandAdjus, Sum(OnStoreLoc) AS SumOfOnStoreLoc, Sum(OnStoreAdj) AS SumOfOnStoreAdj,
+  Sum(OnHandLoc - QtySold - OnHandAdjus + OnStoreLoc - OnStoreAdj) AS TotalAvailStock,
+  Sum(OnStoreLoc - OnStoreAdj) * Item.IssueUnitCost AS MainStoreVal,
+  Sum(OnHandLoc - QtySold - OnHandAdjus + OnStoreLoc - OnStoreAdj) * Item.IssueUnitCost AS TotalVal,
+  Sum(OnHandLoc - QtySold - OnHandAdjus) * Item.IssueUnitCost AS MainLocVal
+  FROM ItemLocation INNER JOIN Item ON Item.ID = ItemLocation.ItemID GROUP BY ItemLocation.ItemID, Item.ItemName, Item.IssueUnitCost;

@@ -38,7 +38,7 @@ Public Class HoldItems
             POS.ItemGridView.Columns(5).Visible = False
             POS.ItemGridView.Columns(6).Visible = False
             POS.ItemGridView.Refresh()
-            Dim Total As Integer
+            Dim Total As Decimal
             For Each drv As DataGridViewRow In POS.ItemGridView.Rows
                 Total += drv.Cells(3).Value
                 POS.txtSubTotal.Text = Total.ToString
@@ -74,7 +74,7 @@ Public Class HoldItems
         POS.ItemGridView.Columns(5).Visible = False
         POS.ItemGridView.Columns(6).Visible = False
         POS.ItemGridView.Refresh()
-        Dim Total As Integer
+        Dim Total As Decimal
         For Each drv As DataGridViewRow In POS.ItemGridView.Rows
             Total += drv.Cells(3).Value
             POS.txtSubTotal.Text = Total.ToString

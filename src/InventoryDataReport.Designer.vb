@@ -1478,3 +1478,14 @@ Public Class InventoryDataReport
         End Property
     End Class
 End Class
+
+Namespace InventoryDataReportTableAdapters
+
+    Public Class InventoryValueReportTableAdapter
+        Inherits DatastoreTableAdapter
+
+        Public Overridable Function Fill(ByVal dataTable As InventoryDataReport.InventoryValueReportDataTable) As Integer
+            Return FillFrom(dataTable, "SELECT * FROM InventoryValueReport")
+        End Function
+    End Class
+End Namespace

@@ -611,4 +611,8 @@ Public Class IxvoTraPOS
         Me.Close()
 
     End Sub
+
+    Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
+        Help.ShowDialog()
+    End Sub
 End Class

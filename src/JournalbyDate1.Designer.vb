@@ -1335,3 +1335,14 @@ Partial Public Class JournalbyDate
         End Property
     End Class
 End Class
+
+Namespace JournalbyDateTableAdapters
+
+    Public Class PrintJournalbydateTableAdapter
+        Inherits DatastoreTableAdapter
+
+        Public Overridable Function Fill(ByVal dataTable As JournalbyDate.PrintJournalbydateDataTable) As Integer
+            Return FillFrom(dataTable, "SELECT * FROM PrintJournalbydate")
+        End Function
+    End Class
+End Namespace

@@ -40,7 +40,7 @@ Partial Public Class POS
             Me.ItemGridView.Refresh()
             ' tot starts at zero on each press, so the subtotal is rebuilt from the grid rather
             ' than added to.
-            Dim tot As Integer
+            Dim tot As Decimal
 
 
             Dim e1 As DataGridViewRow
@@ -92,7 +92,7 @@ Partial Public Class POS
             ItemGridView.Columns(4).Visible = False
             ItemGridView.Columns(5).Visible = False
             Me.ItemGridView.Refresh()
-            Dim tot As Integer
+            Dim tot As Decimal
 
             Dim a As DataGridViewRow
             ' Same running total as in the quantity branch, over the reloaded rows.
@@ -133,7 +133,7 @@ Partial Public Class POS
             ItemGridView.Columns(4).Visible = False
             ItemGridView.Columns(5).Visible = False
             Me.ItemGridView.Refresh()
-            Dim tot As Integer
+            Dim tot As Decimal
 
 
             Dim e1 As DataGridViewRow
@@ -171,7 +171,7 @@ Partial Public Class POS
             ItemGridView.Columns(4).Visible = False
             ItemGridView.Columns(5).Visible = False
             Me.ItemGridView.Refresh()
-            Dim tot As Integer
+            Dim tot As Decimal
 
             Dim a As DataGridViewRow
             For Each a In ItemGridView.Rows
@@ -209,7 +209,7 @@ Partial Public Class POS
             ItemGridView.Columns(4).Visible = False
             ItemGridView.Columns(5).Visible = False
             Me.ItemGridView.Refresh()
-            Dim tot As Integer
+            Dim tot As Decimal
 
 
             Dim e1 As DataGridViewRow
@@ -247,7 +247,7 @@ Partial Public Class POS
             ItemGridView.Columns(4).Visible = False
             ItemGridView.Columns(5).Visible = False
             Me.ItemGridView.Refresh()
-            Dim tot As Integer
+            Dim tot As Decimal
 
             Dim a As DataGridViewRow
             For Each a In ItemGridView.Rows
@@ -285,7 +285,7 @@ Partial Public Class POS
             ItemGridView.Columns(4).Visible = False
             ItemGridView.Columns(5).Visible = False
             Me.ItemGridView.Refresh()
-            Dim tot As Integer
+            Dim tot As Decimal
 
 
             Dim e1 As DataGridViewRow
@@ -323,7 +323,7 @@ Partial Public Class POS
             ItemGridView.Columns(4).Visible = False
             ItemGridView.Columns(5).Visible = False
             Me.ItemGridView.Refresh()
-            Dim tot As Integer
+            Dim tot As Decimal
 
             Dim a As DataGridViewRow
             For Each a In ItemGridView.Rows
@@ -361,7 +361,7 @@ Partial Public Class POS
             ItemGridView.Columns(4).Visible = False
             ItemGridView.Columns(5).Visible = False
             Me.ItemGridView.Refresh()
-            Dim tot As Integer
+            Dim tot As Decimal
 
 
             Dim e1 As DataGridViewRow
@@ -399,7 +399,7 @@ Partial Public Class POS
             ItemGridView.Columns(4).Visible = False
             ItemGridView.Columns(5).Visible = False
             Me.ItemGridView.Refresh()
-            Dim tot As Integer
+            Dim tot As Decimal
 
             Dim a As DataGridViewRow
             For Each a In ItemGridView.Rows

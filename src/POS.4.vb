@@ -50,7 +50,7 @@ Partial Public Class POS
                 ' and due is total minus tendered. Example: amounts 4 and 6, tax 1, tendered 5
                 ' give subtotal 10, total 11, due 6. If the grid has no rows, the loop body never
                 ' runs and the three boxes keep their previous values.
-                Dim total As Integer
+                Dim total As Decimal
                 For Each row As DataGridViewRow In ItemGridView.Rows
                     total += row.Cells(3).Value
                     txtSubTotal.Text = total.ToString
@@ -108,7 +108,7 @@ Partial Public Class POS
 
                 ItemGridView.Refresh()
 
-                Dim total As Integer
+                Dim total As Decimal
                 For Each row As DataGridViewRow In ItemGridView.Rows
 
                     total += row.Cells(3).Value
@@ -154,7 +154,7 @@ Partial Public Class POS
                 ItemGridView.Columns.Item(5).Visible = False
                 ItemGridView.Refresh()
 
-                Dim total As Integer
+                Dim total As Decimal
                 For Each row As DataGridViewRow In ItemGridView.Rows
                     total += row.Cells(3).Value
                     txtSubTotal.Text = total.ToString
@@ -198,7 +198,7 @@ Partial Public Class POS
 
                 ItemGridView.Refresh()
 
-                Dim total As Integer
+                Dim total As Decimal
                 For Each row As DataGridViewRow In ItemGridView.Rows
 
                     total += row.Cells(3).Value
@@ -242,7 +242,7 @@ Partial Public Class POS
                 ItemGridView.Columns.Item(5).Visible = False
                 ItemGridView.Refresh()
 
-                Dim total As Integer
+                Dim total As Decimal
                 For Each row As DataGridViewRow In ItemGridView.Rows
                     total += row.Cells(3).Value
                     txtSubTotal.Text = total.ToString
@@ -286,7 +286,7 @@ Partial Public Class POS
 
                 ItemGridView.Refresh()
 
-                Dim total As Integer
+                Dim total As Decimal
                 For Each row As DataGridViewRow In ItemGridView.Rows
 
                     total += row.Cells(3).Value
@@ -329,7 +329,7 @@ Partial Public Class POS
                 ItemGridView.Columns.Item(5).Visible = False
                 ItemGridView.Refresh()
 
-                Dim total As Integer
+                Dim total As Decimal
                 For Each row As DataGridViewRow In ItemGridView.Rows
                     total += row.Cells(3).Value
                     txtSubTotal.Text = total.ToString
@@ -373,7 +373,7 @@ Partial Public Class POS
 
                 ItemGridView.Refresh()
 
-                Dim total As Integer
+                Dim total As Decimal
                 For Each row As DataGridViewRow In ItemGridView.Rows
 
                     total += row.Cells(3).Value
@@ -415,7 +415,7 @@ Partial Public Class POS
                 ItemGridView.Columns.Item(5).Visible = False
                 ItemGridView.Refresh()
 
-                Dim total As Integer
+                Dim total As Decimal
                 For Each row As DataGridViewRow In ItemGridView.Rows
                     total += row.Cells(3).Value
                     txtSubTotal.Text = total.ToString
@@ -459,7 +459,7 @@ Partial Public Class POS
 
                 ItemGridView.Refresh()
 
-                Dim total As Integer
+                Dim total As Decimal
                 For Each row As DataGridViewRow In ItemGridView.Rows
 
                     total += row.Cells(3).Value

@@ -35,7 +35,7 @@ Partial Public Class POS
             ' they end up matching the full list. With no rows they keep their old values. For
             ' example, subtotal 40, tax 4 and tendered 50 give a total of 44 and 6 change due as
             ' -6.
-            Dim TotalItem As Integer = 0
+            Dim TotalItem As Decimal = 0
 
             For Each rowItem As DataGridViewRow In ItemGridView.Rows
 
@@ -52,7 +52,7 @@ Partial Public Class POS
         Else
             ' A receipt number is set only once per order. It is the number of distinct ReceiptNo
             ' rows the grouped query lists.
-            If txtReceiptNo.Text = "" Then
+            If txtReceiptNo.Text = "None" Then
                 IxvoTraselect("Select ReceiptNo FROM [Transaction]GROUP BY ReceiptNo")
                 ReceiptGridView.Visible = False
                 filltable(ReceiptGridView)
@@ -64,7 +64,7 @@ Partial Public Class POS
             sql = "INSERT INTO [Transaction] ( ItemID, Description, Barcode, Location, CategoryID, TaxRateID, Price, Qty, Amount, Status, UserID, ReceiptNo, AccCode )" & _
                    "SELECT Item.ID, Item.ItemName, Item.Barcode, Item.LocationID, Item.SubCategoryID, Item.TaxRateID, Price, '" & SqlText(Me.txtQty.Text) & "' as [Qty], Qty*Item.Price as [Amount], '" & SqlText(Me.txtOrder.Text) & "' as [Status], '" & SqlText(User.txtUsername.Text) & "' as [UserID], '" & SqlText(Me.txtReceiptNo.Text) & "' as [ReceiptNo], Item.AccCode " & _
                    "FROM Item " & _
-                   "WHERE ItemID= '" & SqlText(Me.lbScanItem.Text) & "'ORDER BY ID DESC"
+                   "WHERE Item.ID= '" & SqlText(Me.lbScanItem.Text) & "'ORDER BY ID DESC"
 
             ' The command is only prepared here. The insert runs when da.Fill executes it below.
             Try
@@ -99,7 +99,7 @@ Partial Public Class POS
 
                     ItemGridView.Refresh()
 
-                    Dim TotalItem As Integer = 0
+                    Dim TotalItem As Decimal = 0
 
                     For Each rowItem As DataGridViewRow In ItemGridView.Rows
                         TotalItem += rowItem.Cells(3).Value

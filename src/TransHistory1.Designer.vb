@@ -883,3 +883,10 @@ Public Class TransHistory1
         End Property
     End Class
 End Class
+
+Namespace TransHistory1TableAdapters
+
+    Public Class TransHistoryTableAdapter
+        Inherits DatastoreTableAdapter
+    End Class
+End Namespace

@@ -27,7 +27,7 @@ Public Class TransferDetails
 
         ' The label only changes inside the loop, so with no bank rows it keeps its designer text
         ' "0:00".
-        Dim bath As Integer
+        Dim bath As Decimal
         For Each row1 As DataGridViewRow In BankGridView.Rows()
 
             bath += row1.Cells(4).Value
@@ -86,7 +86,7 @@ Public Class TransferDetails
 
         btnWithdrawal.Enabled = False
 
-        Dim bath As Integer
+        Dim bath As Decimal
         For Each row2 As DataGridViewRow In BankGridView.Rows()
 
             bath += row2.Cells(4).Value
@@ -134,7 +134,7 @@ Public Class TransferDetails
 
         ' Entered 100 is stored as -100. Text that is not a number throws InvalidCastException
         ' before anything is inserted.
-        Dim total As Integer = Me.txtTrans.Text * -1
+        Dim total As Decimal = Me.txtTrans.Text * -1
 
         Dim INS3 As String = "INSERT INTO tblBank(AccDescription, Voucher, AccNo, TransAmount, Status, Bank)  VALUES('" & Replace(Me.txtAccDes.Text, "'", "''") & "', '" & Replace(Me.txtPay.Text, "'", "''") & "', '" & Replace(Me.txtAccNo.Text, "'", "''") & "',  " & total & ", '" & "Withdrawed" & "', '" & Replace(Me.txtBank.Text, "'", "''") & "')"
 
@@ -148,7 +148,7 @@ Public Class TransferDetails
 
         btnWithdrawal.Enabled = False
 
-        Dim bath As Integer
+        Dim bath As Decimal
         For Each row3 As DataGridViewRow In BankGridView.Rows()
 
             bath += row3.Cells(4).Value

@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft ReportViewer (WinForms), which no registry here serves. RefreshReport
 ' loads the named report definition from the program's embedded resources (and says so when it is
-' missing) and shows, in a grid, the rows of the data source that the report names.
+' missing) and shows, in a grid, the fields the report lists of the data source that it names.
 Imports System.IO
 Imports System.Xml.Linq
 
@@ -40,8 +40,13 @@ Namespace Global.Microsoft.Reporting.WinForms
             End If
             Dim definition As XDocument = XDocument.Load(stream)
             Dim dataSetName As String = definition.Descendants().First(Function(x) x.Name.LocalName = "DataSetName").Value
+            Dim fields As List(Of String) = definition.Descendants().Where(Function(x) x.Name.LocalName = "DataField").Select(Function(x) x.Value).ToList()
             Title.Text = LocalReport.ReportEmbeddedResource
             Grid.DataSource = LocalReport.DataSources.First(Function(d) d.Name = dataSetName).Value
+            For Each column As DataGridViewColumn In Grid.Columns
+                column.Visible = fields.Contains(column.DataPropertyName)
+                If column.Visible Then column.DisplayIndex = fields.IndexOf(column.DataPropertyName)
+            Next
         End Sub
     End Class
 
