@@ -17,6 +17,7 @@ Public MustInherit Class Harness
     ''' What to do, once, in the next dialog of a form type instead of closing it.
     ''' </summary>
     Protected ReadOnly Within As New Dictionary(Of Type, Action(Of Form))
+    Private ReadOnly handled As New HashSet(Of Form)
 
     Protected Sub New()
         Directory.CreateDirectory(Folder)
@@ -37,10 +38,15 @@ Public MustInherit Class Harness
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.Modal AndAlso Within.ContainsKey(f.GetType()) Then
+                                       If handled.Contains(f) Then
+                                       ElseIf f.Modal AndAlso Within.ContainsKey(f.GetType()) Then
                                            Dim handler As Action(Of Form) = Within(f.GetType())
                                            Within.Remove(f.GetType())
-                                           handler(f)
+                                           handled.Add(f)
+                                           f.BeginInvoke(Sub()
+                                                             handler(f)
+                                                             handled.Remove(f)
+                                                         End Sub)
                                        ElseIf f.Modal AndAlso f.Visible Then
                                            Said.Add(DialogText(f))
                                            f.DialogResult = answer
