@@ -72,7 +72,6 @@ Partial Class AddPurchaseOrder
         '
         'CboVendor
         '
-        Me.CboVendor.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.VendorBindingSource, "BusinessName", True))
         Me.CboVendor.DataSource = Me.VendorBindingSource
         Me.CboVendor.DisplayMember = "BusinessName"
         Me.CboVendor.FormattingEnabled = True

@@ -104,9 +104,13 @@ Public MustInherit Class Harness
     ''' Clicks a grid cell as a user would: it becomes the current cell, then CellClick is raised.
     ''' </summary>
     Protected Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal column As Integer = 0)
+        Answering(Sub() CellClick(grid, row, column))
+    End Sub
+
+    Protected Shared Sub CellClick(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal column As Integer = 0)
         grid.CurrentCell = grid.Rows(row).Cells(column)
         Dim onCellClick As MethodInfo = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Answering(Sub() onCellClick.Invoke(grid, {New DataGridViewCellEventArgs(column, row)}))
+        onCellClick.Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
     End Sub
 
     Protected Sub Click(ByVal button As Button, Optional ByVal answer As DialogResult = DialogResult.OK)

@@ -149,9 +149,7 @@ Public Class SalesTests
 
         Within(GetType(QuataTia.HoldItems)) = Sub(f)
                                                   Dim held = Forms.HoldItems
-                                                  held.HoldGridView.CurrentCell = held.HoldGridView.Rows(0).Cells(1)
-                                                  Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                                  onCellClick.Invoke(held.HoldGridView, {New DataGridViewCellEventArgs(1, 0)})
+                                                  CellClick(held.HoldGridView, 0, 1)
                                                   held.Button1.PerformClick()
                                               End Sub
         Click(pos.Button48)
