@@ -42,11 +42,9 @@ Namespace Global.Microsoft.Reporting.WinForms
             Dim dataSetName As String = definition.Descendants().First(Function(x) x.Name.LocalName = "DataSetName").Value
             Dim fields As List(Of String) = definition.Descendants().Where(Function(x) x.Name.LocalName = "DataField").Select(Function(x) x.Value).ToList()
             Title.Text = LocalReport.ReportEmbeddedResource
-            Grid.DataSource = LocalReport.DataSources.First(Function(d) d.Name = dataSetName).Value
-            For Each column As DataGridViewColumn In Grid.Columns
-                column.Visible = fields.Contains(column.DataPropertyName)
-                If column.Visible Then column.DisplayIndex = fields.IndexOf(column.DataPropertyName)
-            Next
+            Dim source As Object = LocalReport.DataSources.First(Function(d) d.Name = dataSetName).Value
+            Dim view As DataView = If(TypeOf source Is BindingSource, CType(CType(source, BindingSource).List, DataView), CType(source, DataTable).DefaultView)
+            Grid.DataSource = view.ToTable(False, fields.Where(Function(f) view.Table.Columns.Contains(f)).ToArray())
         End Sub
     End Class
 
