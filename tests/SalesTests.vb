@@ -179,4 +179,38 @@ Public Class SalesTests
         Assert.Equal(1, Query("SELECT ID FROM Payment").Rows.Count)
         Assert.Empty(Said)
     End Sub
+    <Fact>
+    Public Sub MoreThan27CaptionsArePagedWithTheArrows()
+        Dim pos = OpenSales()
+        For i As Integer = 1 To 30
+            Execute("INSERT INTO Item (ID, ItemName, SubCategoryID, Price) VALUES ('X" & i & "', 'Snack " & i.ToString("00") & "', 'DR', 1)")
+        Next
+        Press(pos, "DR")
+        Assert.Equal("1", pos.lbPage.Text)
+        Assert.Equal(27, pos.Controls.OfType(Of Button).Count(Function(b) b.Visible AndAlso b.Text.StartsWith("Snack") OrElse b.Visible AndAlso (b.Text = "Coke" OrElse b.Text = "Fanta")))
+        Click(pos.Button72)
+        Assert.Equal("2", pos.lbPage.Text)
+        Assert.True(pos.Controls.OfType(Of Button).Any(Function(b) b.Visible AndAlso b.Text = "Snack 30"))
+        Assert.False(pos.Controls.OfType(Of Button).Any(Function(b) b.Visible AndAlso b.Text = "Coke"))
+        Click(pos.Button72)
+        Assert.Equal("2", pos.lbPage.Text)
+        Click(pos.Button46)
+        Assert.Equal("1", pos.lbPage.Text)
+        Press(pos, "Snack 01")
+        Assert.Equal({"Snack 01 x1 = 1.00"}, Lines(pos))
+    End Sub
+
+    <Fact>
+    Public Sub OtherModificationReopensAClosedCheck()
+        Dim pos = RingUp()
+        Click(pos.Button49)
+        Within(GetType(QuataTia.ClosedCheck)) = Sub(f)
+                                                    CellClick(Forms.ClosedCheck.HoldGridView, 0)
+                                                    Forms.ClosedCheck.Button1.PerformClick()
+                                                End Sub
+        Click(pos.Button51)
+        Assert.Equal({"Coke x1 = 2.50", "Fanta x1 = 1.50"}, Lines(pos))
+        Assert.Equal(4D, CDec(pos.txtSubTotal.Text))
+        Assert.Equal(2, Query("SELECT ID FROM [Transaction] WHERE Status='Order'").Rows.Count)
+    End Sub
 End Class
