@@ -213,4 +213,56 @@ Public Class SalesTests
         Assert.Equal(4D, CDec(pos.txtSubTotal.Text))
         Assert.Equal(2, Query("SELECT ID FROM [Transaction] WHERE Status='Order'").Rows.Count)
     End Sub
+    <Fact>
+    Public Sub PickingAnOutletLeavesOnlyItOnTheSalesScreen()
+        Forms.User.txtUsername.Text = "boss"
+        Within(GetType(QuataTia.DisplayLocation)) = Sub(f)
+                                                        Within(GetType(QuataTia.SelectLocation)) = Sub(s)
+                                                                                                       CellClick(Forms.SelectLocation.SLocGridView, 1, 1)
+                                                                                                       Forms.SelectLocation.btnSelect.PerformClick()
+                                                                                                   End Sub
+                                                        Forms.DisplayLocation.btnSelect.PerformClick()
+                                                    End Sub
+        Answering(Sub() Forms.DisplayLocation.ShowDialog())
+        Assert.Equal({"Bar", ""}, {Forms.DisplayLocation.lbLoc1.Text, Forms.DisplayLocation.lbLoc2.Text})
+        Dim pos = Opened(Forms.POS)
+        Assert.Equal("Bar", pos.txtLoc.Text)
+        Assert.Equal({"Bar"}, {pos.Button41, pos.Button40, pos.Button39}.Where(Function(b) b.Visible).Select(Function(b) b.Text).ToArray())
+    End Sub
+    <Fact>
+    Public Sub PrintReceiptDetailPrintsTheOpenOrderAndKeepsIt()
+        Dim pos = RingUp()
+        Click(pos.Button31)
+        Dim receipt As String = File.ReadAllText(Path.Combine(Folder, ".prn"), Text.Encoding.GetEncoding(28591))
+        Assert.Contains("Emp: boss  Chk:1 ", receipt)
+        Assert.Contains("Fanta  1     1.5", receipt)
+        Assert.Equal(2, Lines(pos).Length)
+        Assert.Equal(0, Query("SELECT ID FROM Payment").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub EndCurrentTransactionReadiesTheScreenForTheNextOrder()
+        Dim pos = RingUp()
+        pos.txtTableNo.Text = "4"
+        Click(pos.Button68)
+        Assert.Equal({"None", "", "1"}, {pos.txtReceiptNo.Text, pos.txtTableNo.Text, pos.lbPage.Text})
+        Assert.True(pos.Controls.OfType(Of Button).Any(Function(b) b.Visible AndAlso b.Text = "DR"))
+    End Sub
+
+    <Fact>
+    Public Sub LogOffIsRefusedWithAnOpenOrderAndElseReturnsToSignIn()
+        Execute("INSERT INTO tbluseraccounts (Username, Password, AccessLevel) VALUES ('boss', 'pw', 'Administrator')")
+        Opened(Forms.IxvoTraPOS)
+        Forms.User.Hide()
+        Dim pos = RingUp()
+        Click(pos.Button50)
+        Assert.Equal({"You cannot exit without end the order on the screen"}, Said)
+        Assert.True(pos.Visible)
+        Click(pos.Button49)
+        Said.Clear()
+        Click(pos.Button50)
+        Assert.False(pos.Visible)
+        Assert.True(Forms.User.Visible)
+        Assert.False(Forms.IxvoTraPOS.MenuStrip1.Enabled)
+    End Sub
 End Class
