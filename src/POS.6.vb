@@ -103,9 +103,9 @@ Partial Public Class POS
             Button24.Click, Button25.Click, Button26.Click, Button27.Click
         Dim caption As String = CType(sender, Button).Text
         If txtItem.Text = "" Then
-            sql = "SELECT ID, ItemName, SubCategoryID FROM Item WHERE (SubCategoryID ='" & Replace(caption, "'", "''") & " ')"
+            sql = "SELECT ID, ItemName, SubCategoryID FROM Item WHERE SubCategoryID=?"
             txtItem.Text = caption
-            Catbtn()
+            Catbtn(caption)
         ElseIf lbItem.Text = caption Then
             Save.IxvoTraupdate("UPDATE [Transaction] SET [Transaction].Qty=[Transaction].Qty +'1', [Transaction].Amount= ([Transaction].Qty + '1')*[Transaction].Price WHERE ((Transaction.ID)= ?)", Val(txtTransID.Text))
             LoadOrder()

@@ -18,7 +18,7 @@ Public Class PurchasetoLocation
         IxvoTrainsert("INSERT INTO ItemLocation (ItemID, Description, CategoryID, IssueUnitCost, " & target & ") SELECT Item.ID, Item.ItemName, Item.SubCategoryID, PurchaseOrderDetails.UnitCost, PurchaseOrderDetails.OrderQuantity " & _
                       "FROM PurchaseOrderDetails INNER JOIN Item ON Item.ID = PurchaseOrderDetails.ItID WHERE PurchaseOrderDetails.ID=? AND PurchaseOrderDetails.PostedToInventory=?", Val(AddPurchaseOrder.LbDetailId.Text), False)
         IxvoTraupdate("UPDATE PurchaseOrderDetails SET DateReceived=?, PostedToInventory=? WHERE ID=?", Today, True, Val(AddPurchaseOrder.LbDetailId.Text))
-        IxvoTraselect("SELECT PurchaseOrderDetails.ID, PurchaseOrderDetails.ItemID as [Item Name], PurchaseOrderDetails.OrderQuantity as [Quantity], PurchaseOrderDetails.DateReceived as [Received Date], PurchaseOrderDetails.PostedToInventory As [Add To Inventory] FROM PurchaseOrderDetails WHERE PurchaseOrderDetails.PurchaseOrderID=" & Val(AddPurchaseOrder.LbId.Text))
+        IxvoTraselect("SELECT PurchaseOrderDetails.ID, PurchaseOrderDetails.ItemID as [Item Name], PurchaseOrderDetails.OrderQuantity as [Quantity], PurchaseOrderDetails.DateReceived as [Received Date], PurchaseOrderDetails.PostedToInventory As [Add To Inventory] FROM PurchaseOrderDetails WHERE PurchaseOrderDetails.PurchaseOrderID=?", Val(AddPurchaseOrder.LbId.Text))
         filltable(AddPurchaseOrder.InvRecGridView)
         Me.Close()
     End Sub
