@@ -21,7 +21,9 @@ Public Class Categories
         If txtCatID.Text = "" Then
             MsgBox("Select to Change")
         Else
+            ' A fresh EditCatagory each time, so its Load reads the picked sub-category.
             EditCatagory.ShowDialog()
+            EditCatagory.Dispose()
         End If
     End Sub
 
