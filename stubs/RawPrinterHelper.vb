@@ -6,7 +6,7 @@ Imports System.IO
 Public Class RawPrinterHelper
     Private _document As FileStream
 
-    Public Shared ReadOnly Property SpoolFolder As String
+    Private Shared ReadOnly Property SpoolFolder As String
         Get
             Dim folder As String = Environment.GetEnvironmentVariable("QUATATIA_SPOOL")
             If String.IsNullOrEmpty(folder) Then folder = Path.GetTempPath()
